@@ -54,12 +54,13 @@ Public Class Form1
 
     ''' <summary>
     ''' Colour and font are picked one after the other; both dialogs live on the form, so each opens
-    ''' with the previous choice.
+    ''' with the previous choice. A cancelled dialog changes nothing. The box gets a copy of the font,
+    ''' as the font dialog may dispose its own when another is picked in it.
     ''' </summary>
     Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles ButtonX1.Click
-        ColorDialog1.ShowDialog()
-        FontDialog1.ShowDialog()
-        TextBoxX1.ForeColor = ColorDialog1.Color
-        TextBoxX1.Font = FontDialog1.Font
+        Dim colourChosen = ColorDialog1.ShowDialog() = DialogResult.OK
+        Dim fontChosen = FontDialog1.ShowDialog() = DialogResult.OK
+        If colourChosen Then TextBoxX1.ForeColor = ColorDialog1.Color
+        If fontChosen Then TextBoxX1.Font = FontDialog1.Font.Clone()
     End Sub
 End Class
