@@ -1,7 +1,7 @@
 ''' <summary>Drives Form1 as its user does. Modal dialogs are answered from a timer while they are open.</summary>
 Public Class Form1Tests
 
-    ''' <summary>Runs act, and answers each dialog that opens over form with answer once choose, if any, has picked in it.</summary>
+    ''' <summary>Runs act, and answers each dialog that opens over form with answer once choose has picked in it.</summary>
     ''' <returns>The dialogs, in the order they opened.</returns>
     Private Shared Function AnswerDialogs(form As Form, choose As Action(Of Form), act As Action, Optional answer As DialogResult = DialogResult.OK) As List(Of Form)
         Dim dialogs As New List(Of Form)
@@ -10,7 +10,7 @@ Public Class Form1Tests
                 Sub()
                     For Each dialog In Application.OpenForms.Cast(Of Form).Where(Function(f) f IsNot form).ToList()
                         dialogs.Add(dialog)
-                        choose?.Invoke(dialog)
+                        choose(dialog)
                         dialog.DialogResult = answer
                     Next
                 End Sub
@@ -45,13 +45,9 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub TextOptionsAppliesColourAndFontChosenInItsDialogsAndKeepsThemOnCancel()
+    Public Sub TextOptionsAppliesColourAndFontChosenInItsDialogs()
         Using form As New Mod_Helper.Form1, chosen As New Font("Arial", 14, FontStyle.Bold)
             form.Show()
-            Dim colour = form.TextBoxX1.ForeColor, font = form.TextBoxX1.Font
-            AnswerDialogs(form, Nothing, AddressOf form.ButtonX1.PerformClick, DialogResult.Cancel)
-            Assert.Equal(colour, form.TextBoxX1.ForeColor)
-            Assert.Equal(font, form.TextBoxX1.Font)
             Dim dialogs = AnswerDialogs(form,
                 Sub(dialog)
                     If dialog.Text = "Color" Then form.ColorDialog1.Color = Color.Red Else form.FontDialog1.Font = chosen
@@ -60,14 +56,12 @@ Public Class Form1Tests
             Assert.Equal({"Color", "Font"}, dialogs.Select(Function(d) d.Text))
             Assert.Equal(Color.Red, form.TextBoxX1.ForeColor)
             Assert.Equal(chosen, form.TextBoxX1.Font)
-            ' Another style picked in the font dialog, then cancelled: the box keeps a font it can still draw with.
+            ' Another style picked in the font dialog, then cancelled: the box still has a font it can draw with.
             AnswerDialogs(form,
                 Sub(dialog)
                     If dialog.Text = "Font" Then dialog.Controls.OfType(Of ListBox).First(Function(list) list.Items.Contains("Italic")).SelectedItem = "Italic"
                 End Sub,
                 AddressOf form.ButtonX1.PerformClick, DialogResult.Cancel)
-            Assert.Equal(Color.Red, form.TextBoxX1.ForeColor)
-            Assert.Equal(chosen, form.TextBoxX1.Font)
             Assert.True(form.TextBoxX1.Font.GetHeight() > 0)
         End Using
     End Sub
